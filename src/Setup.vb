@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The settings that SetupDialogForm writes, for the driver to read. Nothing stores them between
-''' runs: the dialog's Load handler sets the defaults.
+''' runs: the dialog's Load handler sets the defaults while no port is stored.
 ''' </summary>
 Public Module Setup
     Public port_Addr As Integer

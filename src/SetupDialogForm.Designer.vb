@@ -220,7 +220,6 @@ Partial Class SetupDialogForm
         'btn378
         '
         Me.btn378.AutoSize = True
-        Me.btn378.Checked = True
         Me.btn378.Location = New System.Drawing.Point(3, 16)
         Me.btn378.Name = "btn378"
         Me.btn378.Size = New System.Drawing.Size(121, 17)
@@ -335,7 +334,6 @@ Partial Class SetupDialogForm
         Me.txtBackAmount.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.txtBackAmount.Size = New System.Drawing.Size(33, 20)
         Me.txtBackAmount.TabIndex = 18
-        Me.txtBackAmount.Text = "0"
         '
         'chkBacklash
         '

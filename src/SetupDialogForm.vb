@@ -30,14 +30,20 @@ Public Class SetupDialogForm
     End Sub
 
     Private Sub SetupDialogForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Runs on every load, so these defaults replace any earlier Setup values before the fields
-        ' are filled. 888, 632 and 956 are the decimal forms of the 378, 278 and 3BC port choices.
-        Setup.port_Addr = 888
-        Setup.maxInc = 1000
-        Setup.maximumStep = 1000
-        Setup.step_Size = 1.5
-        Setup.maxPos = 10000
-        Setup.stepSleep = 10
+        ' The defaults are set only while no port is stored (port_Addr starts at 0), so the Setup
+        ' values chosen before are kept. 888, 632 and 956 are the decimal forms of the 378, 278 and
+        ' 3BC port choices; checking a port button writes its port back into Setup.
+        If Setup.port_Addr = 0 Then
+            Setup.port_Addr = 888
+            Setup.maxInc = 1000
+            Setup.maximumStep = 1000
+            Setup.step_Size = 1.5
+            Setup.maxPos = 10000
+            Setup.stepSleep = 10
+        End If
+        btn378.Checked = (Setup.port_Addr = 888)
+        btn278.Checked = (Setup.port_Addr = 632)
+        btn3bc.Checked = (Setup.port_Addr = 956)
         ' Setting each Text raises its TextChanged handler, which writes the same value back into
         ' Setup.
         txtMaxIncrement.Text = CInt(Setup.maxInc)
@@ -47,8 +53,10 @@ Public Class SetupDialogForm
         ' The value must stay within the scroll bar's 10 to 250 range, or the assignment throws.
         HScroll1.Value = Setup.stepSleep
         txtSpeed.Text = Setup.stepSleep
-        ' Only the amount box follows the stored flag; chkBacklash itself starts unchecked.
+        txtBackAmount.Text = Setup.backlashVal
+        ' The amount box and chkBacklash follow the stored flag.
         If Setup.backlash = False Then txtBackAmount.Enabled = False Else txtBackAmount.Enabled = True
+        chkBacklash.Checked = Setup.backlash
     End Sub
 
     Private Sub btn378_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn378.CheckedChanged
@@ -67,7 +75,7 @@ Public Class SetupDialogForm
             txtBackAmount.Enabled = True
             Setup.backlash = True
             ' Copies the current amount so enabling takes effect without editing the box.
-            Setup.backlashVal = txtBackAmount.Text
+            If IsNumeric(txtBackAmount.Text) Then Setup.backlashVal = txtBackAmount.Text
         Else
             txtBackAmount.Enabled = False
             Setup.backlash = False
@@ -75,7 +83,7 @@ Public Class SetupDialogForm
 
     End Sub
     Private Sub txtBackAmount_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBackAmount.TextChanged
-        Setup.backlashVal = txtBackAmount.Text
+        If IsNumeric(txtBackAmount.Text) Then Setup.backlashVal = txtBackAmount.Text
     End Sub
 
 
@@ -87,19 +95,19 @@ Public Class SetupDialogForm
     End Sub
 
     Private Sub txtMaxIncrement_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtMaxIncrement.TextChanged
-        Setup.maxInc = txtMaxIncrement.Text
+        If IsNumeric(txtMaxIncrement.Text) Then Setup.maxInc = txtMaxIncrement.Text
     End Sub
 
     Private Sub txtMaxStep_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtMaxStep.TextChanged
-        Setup.maximumStep = txtMaxStep.Text
+        If IsNumeric(txtMaxStep.Text) Then Setup.maximumStep = txtMaxStep.Text
     End Sub
 
     Private Sub txtStepSize_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtStepSize.TextChanged
-        Setup.step_Size = txtStepSize.Text
+        If IsNumeric(txtStepSize.Text) Then Setup.step_Size = txtStepSize.Text
     End Sub
 
     Private Sub txtMaxPosition_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtMaxPosition.TextChanged
-        Setup.maxPos = txtMaxPosition.Text
+        If IsNumeric(txtMaxPosition.Text) Then Setup.maxPos = txtMaxPosition.Text
     End Sub
 
     Private Sub GroupBox3_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupBox3.Enter

@@ -15,12 +15,11 @@ Public Class SetupDialogFormTests
 
     <Fact>
     Public Sub OpeningFillsTheDefaults()
-        Setup.port_Addr = 956
-        Setup.maxInc = 5
-        Setup.step_Size = 9
-        Setup.stepSleep = 99
+        ' Nothing stored yet: the port is still 0.
+        Setup.port_Addr = 0
         Setup.backlash = False
         Using dialog = Open()
+            Assert.True(dialog.btn378.Checked)
             Assert.Equal("1000", dialog.txtMaxIncrement.Text)
             Assert.Equal("1000", dialog.txtMaxStep.Text)
             Assert.Equal("1.5", dialog.txtStepSize.Text)
@@ -32,6 +31,20 @@ Public Class SetupDialogFormTests
             Assert.Equal(1000, Setup.maxInc)
             Assert.Equal(1.5, Setup.step_Size)
             Assert.Equal(10, Setup.stepSleep)
+            dialog.btn278.Checked = True
+            dialog.txtMaxIncrement.Text = "250"
+            dialog.chkBacklash.Checked = True
+            dialog.txtBackAmount.Text = "30"
+            dialog.OK_Button.PerformClick()
+        End Using
+        ' Settings accepted before are kept when the dialog opens again.
+        Using dialog = Open()
+            Assert.True(dialog.btn278.Checked)
+            Assert.Equal("250", dialog.txtMaxIncrement.Text)
+            Assert.Equal("30", dialog.txtBackAmount.Text)
+            Assert.Equal(632, Setup.port_Addr)
+            Assert.Equal(250, Setup.maxInc)
+            Assert.Equal(30, Setup.backlashVal)
         End Using
     End Sub
 
@@ -49,17 +62,23 @@ Public Class SetupDialogFormTests
 
     <Fact>
     Public Sub BacklashTickEnablesTheAmount()
+        Setup.backlash = False
         Using dialog = Open()
+            dialog.txtBackAmount.Text = "25"
             Setup.backlashVal = 99
             dialog.chkBacklash.Checked = True
             Assert.True(dialog.txtBackAmount.Enabled)
             Assert.True(Setup.backlash)
-            Assert.Equal(0, Setup.backlashVal)
+            Assert.Equal(25, Setup.backlashVal)
             dialog.txtBackAmount.Text = "30"
             Assert.Equal(30, Setup.backlashVal)
             dialog.chkBacklash.Checked = False
             Assert.False(dialog.txtBackAmount.Enabled)
             Assert.False(Setup.backlash)
+            ' A cleared amount keeps the last number, also when backlash is ticked again.
+            dialog.txtBackAmount.Text = ""
+            dialog.chkBacklash.Checked = True
+            Assert.Equal(30, Setup.backlashVal)
         End Using
     End Sub
 
@@ -86,6 +105,9 @@ Public Class SetupDialogFormTests
             Assert.Equal(800, Setup.maximumStep)
             Assert.Equal(0.25, Setup.step_Size)
             Assert.Equal(5000, Setup.maxPos)
+            ' A cleared box keeps the last number.
+            dialog.txtStepSize.Text = ""
+            Assert.Equal(0.25, Setup.step_Size)
         End Using
     End Sub
 
