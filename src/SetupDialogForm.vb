@@ -46,7 +46,7 @@ Public Class SetupDialogForm
         btn3bc.Checked = (Setup.port_Addr = 956)
         ' Setting each Text raises its TextChanged handler, which writes the same value back into
         ' Setup.
-        txtMaxIncrement.Text = CInt(Setup.maxInc)
+        txtMaxIncrement.Text = Setup.maxInc
         txtMaxStep.Text = Setup.maximumStep
         txtStepSize.Text = Setup.step_Size
         txtMaxPosition.Text = Setup.maxPos
